@@ -51,11 +51,9 @@ Public Class Form1
         Dim today_mm As Integer
         Dim today_dd As Integer
 
-        ' These positions assume the date string is in the form yyyy/mm/dd, such as 2024/03/05. A
-        ' different short date format would break this parsing.
-        today_yy = CInt(Mid(Today, 1, 4))
-        today_mm = CInt(Mid(Today, 6, 2))
-        today_dd = CInt(Mid(Today, 9, 2))
+        today_yy = Year(Today)
+        today_mm = Month(Today)
+        today_dd = Day(Today)
 
         wTodayYyTextBox.Text = CStr(today_yy)
         wTodayMmTextBox.Text = CStr(today_mm)
