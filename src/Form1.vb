@@ -81,8 +81,8 @@ Public Class Form1
 
     '和暦西暦－(西暦へ)－和暦西暦の計算
     Private Sub wButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles wButton.Click
-        Dim iesd As Integer
-        Dim birthdayYear As String
+        Dim iSeireki_Yy As Integer
+        Dim gengo As String
         Dim iBirthday_Yy As Integer
         Dim iBirthday_Mm As Integer
         Dim iBirthday_Dd As Integer
@@ -143,19 +143,19 @@ Public Class Form1
             Exit Sub
         End If
 
-        birthdayYear = gengoComboBox.Text
+        gengo = gengoComboBox.Text
         ' Converts the era year to a Western year. A result of 0 means the era name or year was
         ' not found in the table.
-        iesd = Seireki(birthdayYear, iBirthday_Yy)
+        iSeireki_Yy = Seireki(gengo, iBirthday_Yy)
         '入力された年に該当する元号が無ければエラーになってしまうので
-        If iesd = 0 Then
+        If iSeireki_Yy = 0 Then
             MsgBox("その元号では" & CStr(iBirthday_Yy) & "年はありません。")
             MsgBox(gengoComboBox.Text)
             Exit Sub
         End If
 
         '文字列(年月日)を数値化する
-        sBirthday = iesd * 10000 + iBirthday_Mm * 100 + iBirthday_Dd
+        sBirthday = iSeireki_Yy * 10000 + iBirthday_Mm * 100 + iBirthday_Dd
         ' Packing as yyyymmdd makes one integer comparison order the two dates. For example,
         ' 1990/6/15 becomes 19900615.
         sToday = iToday_Yy * 10000 + iToday_Mm * 100 + iToday_Dd
@@ -313,8 +313,8 @@ Public Class Form1
     Private Sub wwKeisanButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles wwKeisanButton.Click
         ' Both dates are converted through Seireki before comparison. Each date uses its own era
         ' box, and 元 is accepted as year 1 in both.
-        Dim iesd As Integer
-        Dim birthdayYear As String
+        Dim iSeireki_Yy As Integer
+        Dim gengo As String
         Dim iBirthday_Yy As Integer
         Dim iBirthday_Mm As Integer
         Dim iBirthday_Dd As Integer
@@ -352,15 +352,15 @@ Public Class Form1
             Exit Sub
         End If
 
-        birthdayYear = wwbComboBox.Text
-        iesd = Seireki(birthdayYear, iBirthday_Yy)
+        gengo = wwbComboBox.Text
+        iSeireki_Yy = Seireki(gengo, iBirthday_Yy)
         '入力された年に該当する元号が無ければエラーになってしまうので
-        If iesd = 0 Then
+        If iSeireki_Yy = 0 Then
             MsgBox("その元号では" & CStr(iBirthday_Yy) & "年はありません。")
             Exit Sub
         End If
         '文字列(年月日)を数値化する
-        sBirthday = iesd * 10000 + iBirthday_Mm * 100 + iBirthday_Dd
+        sBirthday = iSeireki_Yy * 10000 + iBirthday_Mm * 100 + iBirthday_Dd
 
         '日付
         If wwtYyTextBox.Text = "元" Then
@@ -388,15 +388,15 @@ Public Class Form1
             Exit Sub
         End If
 
-        birthdayYear = wwtComboBox.Text
-        iesd = Seireki(birthdayYear, iToday_Yy)
+        gengo = wwtComboBox.Text
+        iSeireki_Yy = Seireki(gengo, iToday_Yy)
         '入力された年に該当する元号が無ければエラーになってしまうので
-        If iesd = 0 Then
+        If iSeireki_Yy = 0 Then
             MsgBox("その元号では" & CStr(iToday_Yy) & "年はありません。")
             Exit Sub
         End If
         '文字列(年月日)を数値化する
-        sToday = iesd * 10000 + iToday_Mm * 100 + iToday_Dd
+        sToday = iSeireki_Yy * 10000 + iToday_Mm * 100 + iToday_Dd
         '誕生日と現在の日付を比較してチェック
         If sBirthday > sToday Then
             MsgBox("入力エラーです。")
@@ -411,8 +411,8 @@ Public Class Form1
     Private Sub swKeisanButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles swKeisanButton.Click
         ' The birth date is entered as a Western year. Only the reference date goes through
         ' Seireki.
-        Dim iesd As Integer
-        Dim birthdayYear As String
+        Dim iSeireki_Yy As Integer
+        Dim gengo As String
         Dim iBirthday_Yy As Integer
         Dim iBirthday_Mm As Integer
         Dim iBirthday_Dd As Integer
@@ -475,15 +475,15 @@ Public Class Form1
             Exit Sub
         End If
 
-        birthdayYear = swtComboBox.Text
-        iesd = Seireki(birthdayYear, iToday_Yy)
+        gengo = swtComboBox.Text
+        iSeireki_Yy = Seireki(gengo, iToday_Yy)
         '入力された年に該当する元号が無ければエラーになってしまうので
-        If iesd = 0 Then
+        If iSeireki_Yy = 0 Then
             MsgBox("その元号では" & CStr(iToday_Yy) & "年はありません。")
             Exit Sub
         End If
         '文字列(年月日)を数値化する
-        sToday = iesd * 10000 + iToday_Mm * 100 + iToday_Dd
+        sToday = iSeireki_Yy * 10000 + iToday_Mm * 100 + iToday_Dd
         '誕生日と現在の日付を比較してチェック
         If sBirthday > sToday Then
             MsgBox("入力エラーです。")
