@@ -92,7 +92,7 @@ Public Class Form1
 
         Dim sBirthday As Integer
         Dim sToday As Integer
-        Dim tAndd As Double
+        Dim ymdProduct As Double
         Dim iNenrei As Integer
 
         If wBirthdayYyTextBox.Text = "元" Then
@@ -110,15 +110,15 @@ Public Class Form1
         iToday_Dd = CInt(Val(wTodayDdTextBox.Text))
 
         '空欄チェック
-        tAndd = iBirthday_Yy * iBirthday_Mm * iBirthday_Dd
+        ymdProduct = iBirthday_Yy * iBirthday_Mm * iBirthday_Dd
         ' Val turns an empty or non-numeric box into 0, so a zero product means at least one field
         ' was blank or zero.
-        If tAndd = 0 Then
+        If ymdProduct = 0 Then
             MsgBox("入力エラーです。")
             Exit Sub
         End If
-        tAndd = iToday_Yy * iToday_Mm * iToday_Dd
-        If tAndd = 0 Then
+        ymdProduct = iToday_Yy * iToday_Mm * iToday_Dd
+        If ymdProduct = 0 Then
             MsgBox("入力エラーです。")
             Exit Sub
         End If
@@ -224,7 +224,7 @@ Public Class Form1
 
         Dim sBirthday As Integer
         Dim sToday As Integer
-        Dim tAndd As Double
+        Dim ymdProduct As Double
 
         Dim iNenrei As Integer
 
@@ -238,13 +238,13 @@ Public Class Form1
         iToday_Dd = CInt(Val(sTodayDdTextBox.Text))
 
         '空欄チェック
-        tAndd = iBirthday_Yy * iBirthday_Mm * iBirthday_Dd
-        If tAndd = 0 Then
+        ymdProduct = iBirthday_Yy * iBirthday_Mm * iBirthday_Dd
+        If ymdProduct = 0 Then
             MsgBox("入力エラーです。")
             Exit Sub
         End If
-        tAndd = iToday_Yy * iToday_Mm * iToday_Dd
-        If tAndd = 0 Then
+        ymdProduct = iToday_Yy * iToday_Mm * iToday_Dd
+        If ymdProduct = 0 Then
             MsgBox("入力エラーです。")
             Exit Sub
         End If
@@ -324,7 +324,7 @@ Public Class Form1
 
         Dim sBirthday As Integer
         Dim sToday As Integer
-        Dim tAndd As Double
+        Dim ymdProduct As Double
         Dim iNenrei As Integer
 
         '生年月日
@@ -336,8 +336,8 @@ Public Class Form1
         iBirthday_Mm = CInt(Val(wwbMmTextBox.Text))
         iBirthday_Dd = CInt(Val(wwbDdTextBox.Text))
         '空欄チェック
-        tAndd = iBirthday_Yy * iBirthday_Mm * iBirthday_Dd
-        If tAndd = 0 Then
+        ymdProduct = iBirthday_Yy * iBirthday_Mm * iBirthday_Dd
+        If ymdProduct = 0 Then
             MsgBox("入力エラーです。")
             Exit Sub
         End If
@@ -372,8 +372,8 @@ Public Class Form1
         iToday_Dd = CInt(Val(wwtDdTextBox.Text))
 
         '空欄チェック
-        tAndd = iToday_Yy * iToday_Mm * iToday_Dd
-        If tAndd = 0 Then
+        ymdProduct = iToday_Yy * iToday_Mm * iToday_Dd
+        If ymdProduct = 0 Then
             MsgBox("入力エラーです。")
             Exit Sub
         End If
@@ -422,7 +422,7 @@ Public Class Form1
 
         Dim sBirthday As Integer
         Dim sToday As Integer
-        Dim tAndd As Double
+        Dim ymdProduct As Double
         Dim iNenrei As Integer
 
         '生年月日
@@ -430,8 +430,8 @@ Public Class Form1
         iBirthday_Mm = CInt(Val(swbMmTextBox.Text))
         iBirthday_Dd = CInt(Val(swbDdTextBox.Text))
         '空欄チェック
-        tAndd = iBirthday_Yy * iBirthday_Mm * iBirthday_Dd
-        If tAndd = 0 Then
+        ymdProduct = iBirthday_Yy * iBirthday_Mm * iBirthday_Dd
+        If ymdProduct = 0 Then
             MsgBox("入力エラーです。")
             Exit Sub
         End If
@@ -459,8 +459,8 @@ Public Class Form1
         iToday_Dd = CInt(Val(swtDdTextBox.Text))
 
         '空欄チェック
-        tAndd = iToday_Yy * iToday_Mm * iToday_Dd
-        If tAndd = 0 Then
+        ymdProduct = iToday_Yy * iToday_Mm * iToday_Dd
+        If ymdProduct = 0 Then
             MsgBox("入力エラーです。")
             Exit Sub
         End If
