@@ -289,21 +289,21 @@ Public Class Form1
         ' difference is reduced by one when the birthday's month and day have not yet been
         ' reached.
         Dim iBirthday_Yy As Integer
-        Dim iBirthday_Dd As Integer
+        Dim iBirthday_MmDd As Integer
         Dim iToday_Yy As Integer
-        Dim iToday_Dd As Integer
+        Dim iToday_MmDd As Integer
         Dim iNenrei As Integer
 
         ' Dividing by 10000 splits off the year. The remainder is mmdd, so month and day compare
         ' as one number.
         iToday_Yy = Int(genzai / 10000)
-        iToday_Dd = genzai - iToday_Yy * 10000
+        iToday_MmDd = genzai - iToday_Yy * 10000
         iBirthday_Yy = Int(birthday / 10000)
-        iBirthday_Dd = birthday - iBirthday_Yy * 10000
+        iBirthday_MmDd = birthday - iBirthday_Yy * 10000
         iNenrei = iToday_Yy - iBirthday_Yy
         ' For example, birthday 19900615 and reference date 20240614 give 2024 - 1990 = 34. Since
         ' 615 > 614, the age is 33. On the birthday itself, the age is not reduced.
-        If iBirthday_Dd > iToday_Dd Then
+        If iBirthday_MmDd > iToday_MmDd Then
             iNenrei = iNenrei - 1
         End If
         NenreiKeisan = iNenrei
