@@ -179,15 +179,15 @@ Public Class Form1
         ' Looks up the Western year for an era name and era year in the table read at load time.
         ' It returns 0 when no row matches, and the callers treat 0 as an error. The one exception
         ' is 平成, which falls back to year + 1988.
-        Dim fin As Boolean
-        fin = False
+        Dim found As Boolean
+        found = False
 
         ' Rows are scanned in file order, and the first match wins. A table row for 平成 therefore
         ' takes priority over the fallback below.
         For ii = 1 To 500
             If dbRecord(ii).dbGengo = gengo Then
                 '追加 
-                fin = True
+                found = True
 
                 ' A year 1 request is answered from the row before the era's year 2 row, so year 1
                 ' is not matched against its own row. If that row is the first one in the table,
@@ -208,7 +208,7 @@ Public Class Form1
         If gengo = "平成" Then
             ' This runs only when no row matched. For example, 平成 5 gives 5 + 1988 = 1993.
             Seireki = warekiNen + 1988
-        ElseIf fin = True Then
+        ElseIf found = True Then
             Seireki = 0
         End If
     End Function
